@@ -1,0 +1,51 @@
+Imports System.Data.SqlClient
+Public Class Form1
+
+    Private Sub ProductsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductsBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.ProductsBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.TestDataSet)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.ProductsTableAdapter.Fill(Me.TestDataSet.Products)
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim a As Integer = InputBox("Enter number of items")
+
+        ' Cells 0, 1 and 2 are ProductID, ProductName and ProductCount, in the grid's column
+        ' order.
+        Dim id As Integer = ProductsDataGridView.SelectedRows(0).Cells(0).Value
+        Dim name As String = ProductsDataGridView.SelectedRows(0).Cells(1).Value
+        Dim count As Integer = ProductsDataGridView.SelectedRows(0).Cells(2).Value
+
+        If count < a Then
+            MsgBox("No enough items", MsgBoxStyle.Critical, "Error")
+        Else
+            ' The last three arguments are the values read from the grid. Zero rows updated means
+            ' the stored row no longer matches them.
+            Dim i As Integer = Me.ProductsTableAdapter.Update(id, name, count - a, _
+                                                              id, name, count)
+            If i = 0 Then
+                MsgBox("someone else updated the db", MsgBoxStyle.Exclamation)
+            End If
+        End If
+        ' Reload so the grid shows the stored count after either outcome.
+        Me.ProductsTableAdapter.Fill(Me.TestDataSet.Products)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim a As Integer = InputBox("Enter number of items")
+
+        Dim id As Integer = ProductsDataGridView.SelectedRows(0).Cells(0).Value
+
+        ' The query checks stock itself, and a zero result is reported as too few items.
+        If Me.ProductsTableAdapter.test(a, id) = 0 Then
+            MsgBox("you don't have enough items")
+        End If
+        Me.ProductsTableAdapter.Fill(Me.TestDataSet.Products)
+    End Sub
+End Class
