@@ -167,6 +167,7 @@ Partial Class Form1
         '
         'ProductsDataGridView
         '
+        Me.ProductsDataGridView.AllowUserToAddRows = False
         Me.ProductsDataGridView.AutoGenerateColumns = False
         Me.ProductsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ProductsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})

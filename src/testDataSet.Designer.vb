@@ -602,3 +602,145 @@ Public Class testDataSet
         End Property
     End Class
 End Class
+
+Namespace testDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ProductsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As NpgsqlDataAdapter
+        
+        Private _connection As NpgsqlConnection
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Friend ReadOnly Property Connection() As NpgsqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New NpgsqlConnection(My.Settings.testConnectionString)
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        'Updates and deletes match the row's original values, NULL matching NULL.
+        Private ReadOnly Property Adapter() As NpgsqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me._adapter = New NpgsqlDataAdapter("SELECT ProductID, ProductName, ProductCount FROM Products ORDER BY ProductID", Me.Connection)
+                    Me._adapter.AcceptChangesDuringUpdate = false
+                    Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO Products (ProductID, ProductName, ProductCount) VALUES (@ProductID, @ProductName, @ProductCount)",  _
+                        "ProductID", "ProductName", "ProductCount")
+                    Me._adapter.UpdateCommand = Me.NewCommand("UPDATE Products SET ProductID = @ProductID, ProductName = @ProductName, ProductCount = @ProductCount WHERE ProductID = @Original_ProductID AND ProductName IS NOT DISTINCT FROM @Original_ProductName AND ProductCount IS NOT DISTINCT FROM @Original_ProductCount",  _
+                        "ProductID", "ProductName", "ProductCount", "Original_ProductID", "Original_ProductName", "Original_ProductCount")
+                    Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM Products WHERE ProductID = @Original_ProductID AND ProductName IS NOT DISTINCT FROM @Original_ProductName AND ProductCount IS NOT DISTINCT FROM @Original_ProductCount",  _
+                        "Original_ProductID", "Original_ProductName", "Original_ProductCount")
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Private Function NewCommand(ByVal commandText As String, ByVal ParamArray parameterNames() As String) As NpgsqlCommand
+            Dim command As NpgsqlCommand = New NpgsqlCommand(commandText, Me.Connection)
+            For Each parameterName As String In parameterNames
+                command.Parameters.Add(New NpgsqlParameter() With {.ParameterName = parameterName,  _
+                    .SourceColumn = parameterName.Replace("Original_", ""),  _
+                    .SourceVersion = If(parameterName.StartsWith("Original_"), DataRowVersion.Original, DataRowVersion.Current)})
+            Next
+            Return command
+        End Function
+        
+        Private Shared Function ExecuteNonQuery(ByVal command As NpgsqlCommand, ByVal ParamArray values() As Object) As Integer
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters(i).Value = If(values(i), Global.System.DBNull.Value)
+            Next
+            Dim previousConnectionState As ConnectionState = command.Connection.State
+            If (previousConnectionState = ConnectionState.Closed) Then
+                command.Connection.Open
+            End If
+            Try 
+                Return command.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = ConnectionState.Closed) Then
+                    command.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        Public Overridable Function Fill(ByVal dataTable As testDataSet.ProductsDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        'Writes the given rows with their row state's command, without accepting them.
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        Public Overloads Overridable Function Update(ByVal ProductID As Integer, ByVal ProductName As String, ByVal ProductCount As Integer, ByVal Original_ProductID As Integer, ByVal Original_ProductName As String, ByVal Original_ProductCount As Integer) As Integer
+            Return ExecuteNonQuery(Me.Adapter.UpdateCommand, ProductID, ProductName, ProductCount, Original_ProductID, Original_ProductName, Original_ProductCount)
+        End Function
+        
+        'Takes a items from product id only where at least a are in stock.
+        Public Overridable Function test(ByVal a As Integer, ByVal id As Integer) As Integer
+            Return ExecuteNonQuery(Me.NewCommand("UPDATE Products SET ProductCount = ProductCount - @a WHERE ProductID = @id AND ProductCount >= @a", "a", "id"), a, id)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Saves the changes of a testDataSet in one transaction.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property ProductsTableAdapter() As ProductsTableAdapter
+        
+        'A failed UpdateAll leaves the data set as it was in any case, so there is nothing to restore.
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        'Writes the inserts, updates and deletes in the order UpdateOrder names, all or none; the rows
+        'are accepted once the transaction commits. Returns the number of rows written.
+        Public Overridable Function UpdateAll(ByVal dataSet As testDataSet) As Integer
+            Dim order() As DataViewRowState = {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted}
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                order = {DataViewRowState.ModifiedCurrent, DataViewRowState.Added, DataViewRowState.Deleted}
+            End If
+            Dim connection As NpgsqlConnection = Me.ProductsTableAdapter.Connection
+            connection.Open
+            Try 
+                Dim result As Integer = 0
+                Using transaction As NpgsqlTransaction = connection.BeginTransaction
+                    For Each state As DataViewRowState In order
+                        result = (result + Me.ProductsTableAdapter.Update(dataSet.Products.Select(Nothing, Nothing, state)))
+                    Next
+                    transaction.Commit
+                End Using
+                dataSet.AcceptChanges
+                Return result
+            Finally
+                connection.Close
+            End Try
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace
