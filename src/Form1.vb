@@ -14,13 +14,15 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim a As Integer = InputBox("Enter number of items")
+        If ProductsDataGridView.SelectedRows.Count = 0 Then Exit Sub
+        Dim a As Integer
+        If Not Integer.TryParse(InputBox("Enter number of items"), a) Then Exit Sub
 
         ' Cells 0, 1 and 2 are ProductID, ProductName and ProductCount, in the grid's column
         ' order.
         Dim id As Integer = ProductsDataGridView.SelectedRows(0).Cells(0).Value
-        Dim name As String = ProductsDataGridView.SelectedRows(0).Cells(1).Value
-        Dim count As Integer = ProductsDataGridView.SelectedRows(0).Cells(2).Value
+        Dim name As String = TryCast(ProductsDataGridView.SelectedRows(0).Cells(1).Value, String)
+        Dim count As Integer = If(IsDBNull(ProductsDataGridView.SelectedRows(0).Cells(2).Value), 0, ProductsDataGridView.SelectedRows(0).Cells(2).Value)
 
         If count < a Then
             MsgBox("No enough items", MsgBoxStyle.Critical, "Error")
@@ -38,7 +40,9 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim a As Integer = InputBox("Enter number of items")
+        If ProductsDataGridView.SelectedRows.Count = 0 Then Exit Sub
+        Dim a As Integer
+        If Not Integer.TryParse(InputBox("Enter number of items"), a) Then Exit Sub
 
         Dim id As Integer = ProductsDataGridView.SelectedRows(0).Cells(0).Value
 

@@ -33,6 +33,30 @@ Public Class ProductsTests
             .UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete}
     End Function
 
+    'Clicks button on Form1 (started on the stored products) with grid row (none if -1) selected,
+    'answering the input box with answer (Nothing cancels it) and closing each message box.
+    Private Shared Sub ClickOnForm(ByVal button As String, ByVal row As Integer, ByVal answer As String)
+        Using form As New Form1(), answerer As New Timer() With {.Interval = 100}
+            form.Show()
+            Dim grid As DataGridView = form.Controls("ProductsDataGridView")
+            grid.ClearSelection()
+            If row >= 0 Then grid.Rows(row).Selected = True
+            AddHandler answerer.Tick, Sub()
+                                          For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                              Dim box As TextBox = dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
+                                              If box IsNot Nothing AndAlso answer IsNot Nothing Then
+                                                  box.Text = answer
+                                                  dialog.AcceptButton.PerformClick()
+                                              Else
+                                                  dialog.Close()
+                                              End If
+                                          Next
+                                      End Sub
+            answerer.Start()
+            CType(form.Controls(button), Button).PerformClick()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Start_FillListsTheStoredProductsAndReloadsThem()
         Seed(1, "Pen", 10, 2, Nothing, 5)
@@ -85,6 +109,15 @@ Public Class ProductsTests
         Assert.Equal(1, adapter.Update(1, "Pen", 7, 1, "Pen", 10))
         Assert.Equal(0, adapter.Update(1, "Pen", 4, 1, "Pen", 10))
         Assert.Equal("1 Pen 7", Stored())
+
+        'On the form: a cancelled input or no selected row takes nothing; a row without a name gives its
+        'items, and one without a count has too few.
+        Seed(1, "Pen", 10, 2, Nothing, 5, 3, "Ink", Nothing)
+        ClickOnForm("Button1", 0, Nothing)
+        ClickOnForm("Button1", -1, "4")
+        ClickOnForm("Button1", 1, "4")
+        ClickOnForm("Button1", 2, "4")
+        Assert.Equal("1 Pen 10; 2 1; 3 Ink", Stored())
     End Sub
 
     <Fact>
@@ -94,5 +127,11 @@ Public Class ProductsTests
         Assert.Equal(1, adapter.test(10, 1))
         Assert.Equal(0, adapter.test(1, 1))
         Assert.Equal("1 Pen 0", Stored())
+
+        'On the form: text that is no number or no selected row takes nothing.
+        Seed(1, "Pen", 10)
+        ClickOnForm("Button2", 0, "four")
+        ClickOnForm("Button2", -1, "4")
+        Assert.Equal("1 Pen 10", Stored())
     End Sub
 End Class
