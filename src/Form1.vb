@@ -15,8 +15,8 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ProductsDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim a As Integer
-        If Not Integer.TryParse(InputBox("Enter number of items"), a) Then Exit Sub
+        Dim items As Integer
+        If Not Integer.TryParse(InputBox("Enter number of items"), items) Then Exit Sub
 
         ' Cells 0, 1 and 2 are ProductID, ProductName and ProductCount, in the grid's column
         ' order.
@@ -24,14 +24,13 @@ Public Class Form1
         Dim name As String = TryCast(ProductsDataGridView.SelectedRows(0).Cells(1).Value, String)
         Dim count As Integer = If(IsDBNull(ProductsDataGridView.SelectedRows(0).Cells(2).Value), 0, ProductsDataGridView.SelectedRows(0).Cells(2).Value)
 
-        If count < a Then
+        If count < items Then
             MsgBox("No enough items", MsgBoxStyle.Critical, "Error")
         Else
             ' The last three arguments are the values read from the grid. Zero rows updated means
             ' the stored row no longer matches them.
-            Dim i As Integer = Me.ProductsTableAdapter.Update(id, name, count - a, _
-                                                              id, name, count)
-            If i = 0 Then
+            If Me.ProductsTableAdapter.Update(id, name, count - items, _
+                                              id, name, count) = 0 Then
                 MsgBox("someone else updated the db", MsgBoxStyle.Exclamation)
             End If
         End If
@@ -41,13 +40,13 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If ProductsDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim a As Integer
-        If Not Integer.TryParse(InputBox("Enter number of items"), a) Then Exit Sub
+        Dim items As Integer
+        If Not Integer.TryParse(InputBox("Enter number of items"), items) Then Exit Sub
 
         Dim id As Integer = ProductsDataGridView.SelectedRows(0).Cells(0).Value
 
         ' The query checks stock itself, and a zero result is reported as too few items.
-        If Me.ProductsTableAdapter.test(a, id) = 0 Then
+        If Me.ProductsTableAdapter.test(items, id) = 0 Then
             MsgBox("you don't have enough items")
         End If
         Me.ProductsTableAdapter.Fill(Me.TestDataSet.Products)

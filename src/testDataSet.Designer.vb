@@ -688,9 +688,9 @@ Namespace testDataSetTableAdapters
             Return ExecuteNonQuery(Me.Adapter.UpdateCommand, ProductID, ProductName, ProductCount, Original_ProductID, Original_ProductName, Original_ProductCount)
         End Function
         
-        'Takes a items from product id only where at least a are in stock.
-        Public Overridable Function test(ByVal a As Integer, ByVal id As Integer) As Integer
-            Return ExecuteNonQuery(Me.NewCommand("UPDATE Products SET ProductCount = ProductCount - @a WHERE ProductID = @id AND ProductCount >= @a", "a", "id"), a, id)
+        'Takes items from product id only where at least that many are in stock.
+        Public Overridable Function test(ByVal items As Integer, ByVal id As Integer) As Integer
+            Return ExecuteNonQuery(Me.NewCommand("UPDATE Products SET ProductCount = ProductCount - @items WHERE ProductID = @id AND ProductCount >= @items", "items", "id"), items, id)
         End Function
     End Class
     
