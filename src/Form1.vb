@@ -46,7 +46,7 @@ Public Class Form1
         Dim id As Integer = ProductsDataGridView.SelectedRows(0).Cells(0).Value
 
         ' The query checks stock itself, and a zero result is reported as too few items.
-        If Me.ProductsTableAdapter.test(items, id) = 0 Then
+        If Me.ProductsTableAdapter.TakeItems(items, id) = 0 Then
             MsgBox("you don't have enough items")
         End If
         Me.ProductsTableAdapter.Fill(Me.TestDataSet.Products)

@@ -689,7 +689,7 @@ Namespace testDataSetTableAdapters
         End Function
         
         'Takes items from product id only where at least that many are in stock.
-        Public Overridable Function test(ByVal items As Integer, ByVal id As Integer) As Integer
+        Public Overridable Function TakeItems(ByVal items As Integer, ByVal id As Integer) As Integer
             Return ExecuteNonQuery(Me.NewCommand("UPDATE Products SET ProductCount = ProductCount - @items WHERE ProductID = @id AND ProductCount >= @items", "items", "id"), items, id)
         End Function
     End Class

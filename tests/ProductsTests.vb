@@ -124,8 +124,8 @@ Public Class ProductsTests
     Public Sub ValidateByDb_TakesItemsOnlyWhileEnoughAreInStock()
         Seed(1, "Pen", 10)
         Dim adapter As New ProductsTableAdapter()
-        Assert.Equal(1, adapter.test(10, 1))
-        Assert.Equal(0, adapter.test(1, 1))
+        Assert.Equal(1, adapter.TakeItems(10, 1))
+        Assert.Equal(0, adapter.TakeItems(1, 1))
         Assert.Equal("1 Pen 0", Stored())
 
         'On the form: text that is no number or no selected row takes nothing.
